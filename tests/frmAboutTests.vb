@@ -43,4 +43,32 @@ Public Class frmAboutTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EachLinkOpensItsAddress()
+        Dim log As String = IO.Path.GetTempFileName()
+        Dim stubs As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
+        Environment.SetEnvironmentVariable("PATH", stubs & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
+        Dim onLinkClicked = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Using f As New frmAbout()
+            f.Version = " 2.1.0 "
+            f.VersionLink = " http://version.test "
+            f.Support = " http://support.test "
+            f.Mail = " help@mail.test "
+            f.Weblog = " http://weblog.test "
+            Dim clicked As Integer = 0
+            For Each name As String In {"lnkVersion", "lnkSupport", "lnkMail", "lnkWeblog", "lnkSoftDiary"}
+                Dim link As LinkLabel = CType(f.Controls(name), LinkLabel)
+                onLinkClicked.Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+                clicked += 1
+                ' xdg-open runs on its own; wait for its line so the lines keep the clicks' order.
+                Dim waited As Stopwatch = Stopwatch.StartNew()
+                Do While IO.File.ReadAllLines(log).Length < clicked AndAlso waited.Elapsed.TotalSeconds < 10
+                    Threading.Thread.Sleep(20)
+                Loop
+            Next
+        End Using
+        Assert.Equal({"http://version.test", "http://support.test", "mailto:help@mail.test", "http://weblog.test", "http://diary.example/blog.html"}, IO.File.ReadAllLines(log))
+    End Sub
+
 End Class
