@@ -8,12 +8,12 @@ Public NotInheritable Class frmAbout
     ''' Target for the version link, kept apart from the version text shown; it stays Nothing until
     ''' VersionLink is set.
     ''' </summary>
-    Private m_strVersion As String
+    Private m_strVersionLink As String
 
     ''' <summary>
     ''' Runs when the form is first shown, so any title a caller set beforehand is replaced.
     ''' </summary>
-    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "バージョン情報"
     End Sub
 
@@ -95,7 +95,7 @@ Public NotInheritable Class frmAbout
         Set(ByVal Value As String)
             ' Stored rather than displayed, because the link text shows the version number
             ' instead.
-            m_strVersion = Value.Trim()
+            m_strVersionLink = Value.Trim()
 
         End Set
     End Property
