@@ -39,7 +39,7 @@ Public NotInheritable Class frmAbout
 
     Private Sub lnkVersion_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkVersion.LinkClicked
         ' Opens the VersionLink address, not the version number shown in the label.
-        Process.Start(m_strVersion)
+        Process.Start(m_strVersionLink)
     End Sub
 
     Private Sub cmdQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdQuit.Click
