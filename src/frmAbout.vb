@@ -1,6 +1,6 @@
 ''' <summary>
 ''' About dialog; the caller sets the write-only properties before showing it, and each link opens
-''' whatever text it displays.
+''' the text it displays, except the version link, which opens the VersionLink address.
 ''' </summary>
 Public NotInheritable Class frmAbout
 
